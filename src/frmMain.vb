@@ -102,9 +102,9 @@ Public Class frmMain
 
         Dim strList As String = ""
         Dim sList As Integer
+        strList2 = ""
         For sList = Starter To Ender
             strList = sList & " = " & Chr(sList) & vbNewLine
-            ' strList2 is not reset here, so each run appends to the text of earlier runs.
             strList2 += strList
         Next
 
