@@ -100,12 +100,10 @@ Public Class frmMain
             Exit Sub
         End If
 
-        Dim strList As String = ""
         Dim sList As Integer
         strList2 = ""
         For sList = Starter To Ender
-            strList = sList & " = " & Chr(sList) & vbNewLine
-            strList2 += strList
+            strList2 += sList & " = " & Chr(sList) & vbNewLine
         Next
 
         Dim frmList As New frmList
