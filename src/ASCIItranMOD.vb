@@ -2,5 +2,5 @@
 ''' Filled by the ASCII list handler in frmMain before frmList is shown.
 ''' </summary>
 Module ASCIItranMOD
-    Public strList2 As String
+    Public strList As String
 End Module

@@ -8,6 +8,6 @@ Public Class frmList
     End Sub
 
     Private Sub frmList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        txtList.Text = strList2
+        txtList.Text = strList
     End Sub
 End Class

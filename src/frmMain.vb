@@ -101,9 +101,9 @@ Public Class frmMain
         End If
 
         Dim sList As Integer
-        strList2 = ""
+        strList = ""
         For sList = Starter To Ender
-            strList2 += sList & " = " & Chr(sList) & vbNewLine
+            strList += sList & " = " & Chr(sList) & vbNewLine
         Next
 
         Dim frmList As New frmList
